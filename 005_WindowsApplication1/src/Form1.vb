@@ -187,14 +187,15 @@ Public Class Form1
             Unlock(Application.StartupPath & "/atrec.rfd")
             System.IO.File.Delete(Application.StartupPath & "/atrec.rfd")
             System.IO.File.Create(Application.StartupPath & "/atrec.rfd")
-            Application.Exit()
+            ' Application.Exit closes this form again; that close must not call it once more.
+            If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
         Else
             ' Otherwise the current text goes to the recovery file, so it is offered again on the
             ' next start.
             On Error Resume Next
             Unlock(Application.StartupPath & "/atrec.rfd")
             RichTextBox1.SaveFile(Application.StartupPath & "/atrec.rfd", RichTextBoxStreamType.RichText)
-            Application.Exit()
+            If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
         End If
 
     End Sub
@@ -240,6 +241,11 @@ Public Class Form1
             ListBox1.Items.Add("Hash : " & atrec.Text.GetHashCode)
             ListBox1.Items.Add("Length : " & atrec.TextLength & " Chars")
 
+        End If
+
+        ' fsrun.dim marks the first start; the notice deletes it and restarts the program.
+        If File.Exists(Application.StartupPath & "/fsrun.dim") Then
+            Form8.Show()
         End If
 
     End Sub
@@ -448,7 +454,7 @@ Public Class Form1
     End Sub
 
     Private Sub SettingsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SettingsToolStripMenuItem.Click
-        Form13.Show()
+        Form6.Show()
     End Sub
 
     Private Sub ExpressionEvaluatorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExpressionEvaluatorToolStripMenuItem.Click
@@ -537,7 +543,7 @@ Public Class Form1
             FormatThing.SelectionColor = Color.Blue
             FormatThing.Find("Fault", RichTextBoxFinds.MatchCase)
             FormatThing.SelectionColor = Color.Blue
-            RichTextBox1.Text = FormatThing.Text
+            RichTextBox1.Rtf = FormatThing.Rtf
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, ex.Source)
         End Try
@@ -548,7 +554,7 @@ Public Class Form1
         MsgBox("TextFlow will now exit and start Safe Mode.", MsgBoxStyle.Information, "Entering Safe Mode")
         ' The helper is started before the exit, and FormClosing still runs to update the recovery
         ' file.
-        Shell(Application.StartupPath & "/sfmode.exe", AppWinStyle.NormalFocus)
+        Shell(Application.StartupPath & "/sfmode.exe -start", AppWinStyle.NormalFocus)
         Application.Exit()
 
 

@@ -8,7 +8,7 @@ Public Class Form8
     End Sub
 
     Private Sub Form8_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Form12 stays disabled until the restart.
-        Form12.Enabled = False
+        ' The main window stays disabled until the restart.
+        Form1.Enabled = False
     End Sub
 End Class
