@@ -506,7 +506,7 @@ Public Class Form1
 
     Private Sub ColorCodeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ColorCodeToolStripMenuItem.Click
         Try
-            Dim FormatThing As New RichTextBox
+            Dim FormatThing As New SelectingRichTextBox
             FormatThing.Text = RichTextBox1.Text
 
             ' Each Find selects only the first case-sensitive match of that word, and this

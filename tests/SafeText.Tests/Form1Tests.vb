@@ -7,6 +7,7 @@ Public Class Form1Tests
         ' The test host's own command line is not "-start".
         Dim f As New Form1
         Dim titles = Answer(Sub() f.Show())
+        TakeQuitMessage()
         Assert.Equal({"Command Error"}, titles)
         Assert.False(f.Visible)
     End Sub
