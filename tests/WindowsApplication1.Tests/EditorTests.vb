@@ -74,6 +74,16 @@ Public Class EditorTests
     End Sub
 
     <Fact>
+    Public Sub ExitKeepsUnsavedTextForTheNextStart()
+        Dim f = Editor()
+        f.RichTextBox1.Text = "unsaved"
+        f.ExitToolStripMenuItem.PerformClick()
+        TakeQuitMessage()
+        Assert.Equal("unsaved", ReadRtf(EditorFolder.Place("atrec.rfd")))
+        Assert.True(Editor(File.ReadAllText(EditorFolder.Place("atrec.rfd"))).Panel1.Visible)
+    End Sub
+
+    <Fact>
     Public Sub SaveWritesTheFileAndTimer4KeepsItUpToDate()
         Dim target = NewPath(".ctf")
         Dim f = Editor()
