@@ -11,11 +11,7 @@ Public Class Form10
         Dim dialog As SaveFileDialog = Form9.SaveFileDialog1
         If dialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' The second filter is Bitmap; the first, JPEG.
-            If dialog.FilterIndex = 2 Then
-                Form9.PictureBox1.Image.Save(dialog.FileName, ImageFormat.Bmp)
-            Else
-                Form9.PictureBox1.Image.Save(dialog.FileName, ImageFormat.Jpeg)
-            End If
+            Form9.PictureBox1.Image.Save(dialog.FileName, If(dialog.FilterIndex = 2, ImageFormat.Bmp, ImageFormat.Jpeg))
         End If
         Close()
     End Sub
