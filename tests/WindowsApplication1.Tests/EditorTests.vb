@@ -121,9 +121,12 @@ Public Class EditorTests
     End Sub
 
     <Fact>
-    Public Sub FindBoxHideHidesTheFindPanel()
+    Public Sub FindBoxEmptiedThenHideHidesTheFindPanel()
         Dim f = Editor()
+        f.RichTextBox1.Text = "Hello world"
         f.FindToolStripMenuItem.PerformClick()
+        f.TextBox1.Text = "world"
+        f.TextBox1.Text = ""
         f.TextBox1.Text = "#hid"
         Assert.Equal("To Hide Find", f.Label9.Text)
         Assert.True(f.Panel2.Visible)
