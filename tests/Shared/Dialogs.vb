@@ -9,6 +9,8 @@ Public Module Dialogs
     ''' result. Returns the titles of the windows answered, in order.
     ''' </summary>
     Public Function Answer(ByVal action As Action, Optional ByVal result As DialogResult = DialogResult.OK, Optional ByVal answerWith As Action(Of Form) = Nothing) As List(Of String)
+        ' Mono's file dialogs fall back to this folder when the one they remember is gone, and ask about it where it is missing too.
+        IO.Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop))
         Dim titles As New List(Of String)
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
