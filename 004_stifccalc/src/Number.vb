@@ -147,11 +147,11 @@ Public Class Number
         b.rval = -a.rval
         b.ival = -a.ival
         b.modulus = a.modulus
-        ' Negation turns the number by pi; the result is moved back to -pi or above, e.g. -pi/2
-        ' becomes +pi/2.
+        ' Negation turns the number by pi; the result is moved back above -pi, e.g. -pi/2
+        ' becomes +pi/2 and 0 becomes pi.
         b.amplitude -= Math.PI
 
-        If b.amplitude < -Math.PI Then
+        If b.amplitude <= -Math.PI Then
             b.amplitude += 2 * Math.PI
         End If
         Return b
@@ -225,10 +225,13 @@ Public Class Number
         b.modulus * temp))
         c.amplitude = _
             (b.modulus * _
-            Math.Sin((-1) * b.amplitude) * _
-            Math.Log(a.modulus)) - _
+            Math.Sin(b.amplitude) * _
+            Math.Log(a.modulus)) + _
             (a.amplitude * b.modulus * A1)
-
+        If a.modulus = 0 Then
+            ' Zero has no angle; Log(0) would make the amplitude NaN, e.g. for zero squared.
+            c.amplitude = 0
+        End If
 
         c.amplitude = c.amplitude Mod (2 * Math.PI)
         c.rval = c.modulus * Math.Cos(c.amplitude)

@@ -159,6 +159,10 @@ Public Class CalculatorTests
         Dim q = Parts(a / b)
         Assert.Equal({1.5, 0.5}, {q(0), q(1)})
         Assert.Equal({-1.0, 0}, Parts(Number.i ^ New Number(2)).Take(2).ToArray())
+        Dim root As Double = Math.Round(Math.Sqrt(0.5), 12)
+        Assert.Equal({root, root}, Parts(Number.i ^ New Number(0.5)).Take(2).ToArray())
+        Assert.Equal({0.0, 2}, Parts((-New Number(4)) ^ New Number(0.5)).Take(2).ToArray())
+        Assert.Equal({0.0, 0}, Parts(New Number(0) ^ New Number(2)).Take(2).ToArray())
     End Sub
 
     <Fact>
