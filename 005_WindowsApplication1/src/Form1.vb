@@ -17,8 +17,14 @@ Public Class Form1
         'Allows user to Open a new file
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
-            'Loading selected file to pad
-            RichTextBox1.LoadFile(OpenFileDialog1.FileName, RichTextBoxStreamType.RichText)
+            'Loading selected file to pad; a file that is not RTF, such as a text file, loads as plain text
+            Try
+                RichTextBox1.LoadFile(OpenFileDialog1.FileName, RichTextBoxStreamType.RichText)
+            Catch ex As ArgumentException
+                RichTextBox1.LoadFile(OpenFileDialog1.FileName, RichTextBoxStreamType.PlainText)
+            End Try
+            ' Timer4 would otherwise write this document over the file saved before.
+            Timer4.Enabled = False
 
             'Setting title to selected file name
             Me.Text = OpenFileDialog1.FileName + "- Minx Pad [Beta 1]"
@@ -53,7 +59,7 @@ Public Class Form1
             On Error Resume Next
             Unlock(Application.StartupPath & "/atrec.rfd")
             System.IO.File.Delete(Application.StartupPath & "/atrec.rfd")
-            System.IO.File.Create(Application.StartupPath & "/atrec.rfd")
+            System.IO.File.Create(Application.StartupPath & "/atrec.rfd").Close()
         End If
 
     End Sub
@@ -186,7 +192,7 @@ Public Class Form1
             On Error Resume Next
             Unlock(Application.StartupPath & "/atrec.rfd")
             System.IO.File.Delete(Application.StartupPath & "/atrec.rfd")
-            System.IO.File.Create(Application.StartupPath & "/atrec.rfd")
+            System.IO.File.Create(Application.StartupPath & "/atrec.rfd").Close()
             ' Application.Exit closes this form again; that close must not call it once more.
             If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
         Else
@@ -294,8 +300,8 @@ Public Class Form1
 
     Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
 
-        ' Overwrites the saved file once a second; txt.Text is only set by a successful Save
-        ' dialog.
+        ' Overwrites the saved file once a second until another file is opened; txt.Text is only
+        ' set by a successful Save dialog.
         RichTextBox1.SaveFile(txt.Text, RichTextBoxStreamType.RichText)
 
     End Sub

@@ -84,16 +84,23 @@ Public Class EditorTests
     End Sub
 
     <Fact>
-    Public Sub SaveWritesTheFileAndTimer4KeepsItUpToDate()
+    Public Sub SaveWritesTheFileAndTimer4KeepsItUpToDateUntilAnotherIsOpened()
         Dim target = NewPath(".ctf")
         Dim f = Editor()
         f.RichTextBox1.Text = "first"
         Assert.Equal({"Save File"}, Answer(Sub() f.SaveToolStripMenuItem.PerformClick(), answerWith:=ChooseFile(target)))
         Assert.Equal("first", ReadRtf(target))
         Assert.Equal(0, New FileInfo(EditorFolder.Place("atrec.rfd")).Length)
+        File.WriteAllText(EditorFolder.Place("atrec.rfd"), "")
         f.RichTextBox1.Text = "second"
         Assert.True(Pump(Function() ReadRtf(target) = "second", 4))
+        Dim other = NewPath(".rtf")
+        File.WriteAllText(other, Rtf("other"))
+        Answer(Sub() f.OpenToolStripMenuItem.PerformClick(), answerWith:=ChooseFile(other))
+        Pump(Function() False, 2)
+        Assert.Equal("second", ReadRtf(target))
         File.Delete(target)
+        File.Delete(other)
     End Sub
 
     <Fact>
