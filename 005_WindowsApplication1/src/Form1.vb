@@ -341,8 +341,8 @@ Public Class Form1
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         ' Find selects only the first whole-word match; when nothing matches, the selection stays
         ' where it was.
-        RichTextBox1.Find(TextBox1.Text, RichTextBoxFinds.WholeWord)
-        RichTextBox1.Select(1, TextBox1.TextLength)
+        Dim found As Integer = RichTextBox1.Find(TextBox1.Text, RichTextBoxFinds.WholeWord)
+        If found >= 0 Then RichTextBox1.Select(found, TextBox1.TextLength)
         Label7.Text = TextBox1.Text
 
         'Hiding the find panel

@@ -128,11 +128,12 @@ Public Class EditorTests
     End Sub
 
     <Fact>
-    Public Sub FindBoxEmptiedThenHideHidesTheFindPanel()
+    Public Sub FindSelectsTheWordAndFindBoxEmptiedThenHideHidesTheFindPanel()
         Dim f = Editor()
         f.RichTextBox1.Text = "Hello world"
         f.FindToolStripMenuItem.PerformClick()
         f.TextBox1.Text = "world"
+        Assert.Equal({6, 5}, {f.RichTextBox1.SelectionStart, f.RichTextBox1.SelectionLength})
         f.TextBox1.Text = ""
         f.TextBox1.Text = "#hid"
         Assert.Equal("To Hide Find", f.Label9.Text)
