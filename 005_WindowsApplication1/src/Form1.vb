@@ -110,10 +110,10 @@ Public Class Form1
     'Allows the user to change the color of their text they type
     Private Sub ColorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ColorToolStripMenuItem.Click
 
-        ' The dialog result is not checked, so Cancel still applies ColorDialog1.Color, which
-        ' keeps the last chosen colour.
-        ColorDialog1.ShowDialog()
-        RichTextBox1.SelectionColor = ColorDialog1.Color
+        ' Cancel leaves the selection's colour as it is.
+        If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            RichTextBox1.SelectionColor = ColorDialog1.Color
+        End If
         Exit Sub
 
     End Sub
@@ -123,8 +123,9 @@ Public Class Form1
     Private Sub FontToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         ' The dialog limits sizes to 8 through 72 points and only allows fonts that exist.
-        FontDialog1.ShowDialog()
-        RichTextBox1.SelectionFont = FontDialog1.Font
+        If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            RichTextBox1.SelectionFont = FontDialog1.Font
+        End If
 
     End Sub
     'Cut's all of the selected text from the User's text area
@@ -135,11 +136,13 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Declining recovery only hides the panel; the recovery file is left as it is.
+    ''' Declining recovery hides the panel and turns autosave back on, so the recovery file then
+    ''' follows the editor.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Panel1.Hide()
         RichTextBox1.Dock = DockStyle.Fill
+        Timer3.Enabled = True
     End Sub
 
     ''' <summary>
@@ -329,8 +332,9 @@ Public Class Form1
     End Sub
     'Quickly shows you the color change dialog
     Private Sub QuickFindToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuickFindToolStripMenuItem.Click
-        ColorDialog1.ShowDialog()
-        RichTextBox1.SelectionColor = ColorDialog1.Color
+        If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            RichTextBox1.SelectionColor = ColorDialog1.Color
+        End If
     End Sub
 
     Private Sub FindToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FindToolStripMenuItem.Click
