@@ -147,11 +147,11 @@ Public Class Number
         b.rval = -a.rval
         b.ival = -a.ival
         b.modulus = a.modulus
-        ' Negation turns the number by pi; the result is moved back above -pi, e.g. -pi/2
-        ' becomes +pi/2 and 0 becomes pi.
+        ' Negation turns the number by pi; the result is moved back to -pi or above, e.g. -pi/2
+        ' becomes +pi/2.
         b.amplitude -= Math.PI
 
-        If b.amplitude <= -Math.PI Then
+        If b.amplitude < -Math.PI Then
             b.amplitude += 2 * Math.PI
         End If
         Return b
@@ -213,6 +213,10 @@ Public Class Number
     Public Shared Operator ^(ByVal a As Number, ByVal b As Number) As Number
         Dim c As New Number
         Dim A1, B1 As realnum
+        ' The base's angle is taken again from its parts, above -pi and up to pi, so that the
+        ' power is the principal one, e.g. (-1 * -1)^0.5 is 1 and not -1.
+        a = New Number(a)
+        a.findamp()
 
         A1 = Math.Cos(b.amplitude)
         ' B1 is e, the base used for the exponential factor of the modulus.

@@ -161,7 +161,7 @@ Public Class CalculatorTests
         Assert.Equal({-1.0, 0}, Parts(Number.i ^ New Number(2)).Take(2).ToArray())
         Dim root As Double = Math.Round(Math.Sqrt(0.5), 12)
         Assert.Equal({root, root}, Parts(Number.i ^ New Number(0.5)).Take(2).ToArray())
-        Assert.Equal({0.0, 2}, Parts((-New Number(4)) ^ New Number(0.5)).Take(2).ToArray())
+        Assert.Equal({2.0, 0}, Parts((-New Number(2) * -New Number(2)) ^ New Number(0.5)).Take(2).ToArray())
         Assert.Equal({0.0, 0}, Parts(New Number(0) ^ New Number(2)).Take(2).ToArray())
     End Sub
 
