@@ -212,21 +212,17 @@ Public Class Number
     '' ^ is used for raising power
     Public Shared Operator ^(ByVal a As Number, ByVal b As Number) As Number
         Dim c As New Number
-        Dim A1, B1 As realnum
+        Dim A1 As realnum
         ' The base's angle is taken again from its parts, above -pi and up to pi, so that the
         ' power is the principal one, e.g. (-1 * -1)^0.5 is 1 and not -1.
         a = New Number(a)
         a.findamp()
 
         A1 = Math.Cos(b.amplitude)
-        ' B1 is e, the base used for the exponential factor of the modulus.
-        B1 = 2.718281828459045
-        Dim temp As realnum
-        temp = Math.Sin(b.amplitude)
 
         c.modulus = (a.modulus ^ (b.modulus * A1)) * _
-        ((B1) ^ ((-a.amplitude) * _
-        b.modulus * temp))
+        (Math.E ^ ((-a.amplitude) * _
+        b.modulus * Math.Sin(b.amplitude)))
         c.amplitude = _
             (b.modulus * _
             Math.Sin(b.amplitude) * _
@@ -255,7 +251,7 @@ Public Class Number
 
     Public Shared Widening Operator CType(ByVal x As Double) As Number
         ''widening casts are handled automatically
-        Dim c As New Number(CDbl(x))
+        Dim c As New Number(x)
         Return c
     End Operator
 

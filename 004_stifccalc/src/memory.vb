@@ -145,7 +145,6 @@ Public Class memory
 
     Private Sub viewall_Click(ByVal sender As System.Object, ByVal args As System.EventArgs) Handles viewall.Click
         calculator.comment.Text = ""
-        Dim firstValue As String = Convert.ToString(vala)
         MsgBox(A.Text & "=" & Convert.ToString(vala) & Environment.NewLine & B.Text & "=" & Convert.ToString(valb) & Environment.NewLine & C.Text & "=" & Convert.ToString(valc) & Environment.NewLine & D.Text & "=" & Convert.ToString(vald) & Environment.NewLine & E.Text & "=" & Convert.ToString(vale) & Environment.NewLine & F.Text & "=" & Convert.ToString(valf) & Environment.NewLine & M.Text & "=" & Convert.ToString(valm) & Environment.NewLine & X.Text & "=" & Convert.ToString(valx) & Environment.NewLine & Y.Text & "=" & Convert.ToString(valy) & Environment.NewLine)
     End Sub
 
