@@ -236,10 +236,9 @@ Public Class Form1
             ' Autosave stays off while recovery is offered, so the old contents are not replaced
             ' before the user answers.
             Timer3.Enabled = False
-            ' The strings convert to integers; 182 places the editor just right of the recovery
-            ' panel, which is 176 wide.
-            Me.RichTextBox1.Left = "182"
-            Me.RichTextBox1.Top = "27"
+            ' 182 places the editor just right of the recovery panel, which is 176 wide.
+            Me.RichTextBox1.Left = 182
+            Me.RichTextBox1.Top = 27
             Panel1.Show()
 
             ListBox1.Items.Add("Name : atrec.rfd")
