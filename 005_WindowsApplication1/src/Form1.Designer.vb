@@ -98,7 +98,7 @@ Partial Class Form1
         Me.SaveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.COpyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CopyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PasteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.UndoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RedoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -141,7 +141,7 @@ Partial Class Form1
         'EditToolStripMenuItem
         '
         Me.EditToolStripMenuItem.BackColor = System.Drawing.Color.White
-        Me.EditToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CutToolStripMenuItem, Me.COpyToolStripMenuItem, Me.PasteToolStripMenuItem, Me.UndoToolStripMenuItem, Me.RedoToolStripMenuItem, Me.ResetToolStripMenuItem, Me.FindToolStripMenuItem, Me.SelectAllToolStripMenuItem, Me.HideFindToolStripMenuItem})
+        Me.EditToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CutToolStripMenuItem, Me.CopyToolStripMenuItem, Me.PasteToolStripMenuItem, Me.UndoToolStripMenuItem, Me.RedoToolStripMenuItem, Me.ResetToolStripMenuItem, Me.FindToolStripMenuItem, Me.SelectAllToolStripMenuItem, Me.HideFindToolStripMenuItem})
         Me.EditToolStripMenuItem.Name = "EditToolStripMenuItem"
         Me.EditToolStripMenuItem.Size = New System.Drawing.Size(39, 20)
         Me.EditToolStripMenuItem.Text = "Edit"
@@ -719,13 +719,13 @@ Partial Class Form1
         Me.CutToolStripMenuItem.Size = New System.Drawing.Size(200, 22)
         Me.CutToolStripMenuItem.Text = "Cut"
         '
-        'COpyToolStripMenuItem
+        'CopyToolStripMenuItem
         '
-        Me.COpyToolStripMenuItem.BackColor = System.Drawing.Color.White
-        Me.COpyToolStripMenuItem.Image = My.Resources.Resources.editcopy
-        Me.COpyToolStripMenuItem.Name = "COpyToolStripMenuItem"
-        Me.COpyToolStripMenuItem.Size = New System.Drawing.Size(200, 22)
-        Me.COpyToolStripMenuItem.Text = "Copy"
+        Me.CopyToolStripMenuItem.BackColor = System.Drawing.Color.White
+        Me.CopyToolStripMenuItem.Image = My.Resources.Resources.editcopy
+        Me.CopyToolStripMenuItem.Name = "CopyToolStripMenuItem"
+        Me.CopyToolStripMenuItem.Size = New System.Drawing.Size(200, 22)
+        Me.CopyToolStripMenuItem.Text = "Copy"
         '
         'PasteToolStripMenuItem
         '
@@ -869,7 +869,7 @@ Partial Class Form1
     Friend WithEvents SaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EditToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents COpyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip

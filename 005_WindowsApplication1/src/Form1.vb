@@ -72,7 +72,7 @@ Public Class Form1
 
     End Sub
     'Copy all selected text from text area
-    Private Sub COpyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles COpyToolStripMenuItem.Click
+    Private Sub CopyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToolStripMenuItem.Click
 
         RichTextBox1.Copy()
 

@@ -17,7 +17,7 @@ Public Class Form9
         PictureBox1.Image = Bitmap
     End Sub
 
-    Private Sub RefreshToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshToolStripMenuItem1.Click
+    Private Sub RefreshToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshToolStripMenuItem.Click
         Dim ScreenSize As Rectangle = Screen.PrimaryScreen.Bounds
 
         Dim Bitmap As New Bitmap(ScreenSize.Width, ScreenSize.Height, PixelFormat.Format32bppArgb)
