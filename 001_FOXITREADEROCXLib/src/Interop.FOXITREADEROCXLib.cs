@@ -33,7 +33,7 @@ namespace FOXITREADEROCXLib {
             // The connection point is looked up by the event interface's IID; if the control does
             // not source that interface, FindConnectionPoint fails and no events can be wired.
             this.m_ConnectionPointContainer.FindConnectionPoint(ref g, out pVal);
-            this.m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint) pVal;
+            this.m_ConnectionPoint = pVal;
             // The sink list is created here rather than in the constructor, so it exists only once
             // Init has run.
             this.m_aEventSinkHelpers = new global::System.Collections.ArrayList();

@@ -33,8 +33,7 @@ namespace AxFOXITREADEROCXLib {
             if ((this.ocx == null)) {
                 throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("OpenFile", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            bool retVal =  this.ocx.OpenFile(strFilePath);
-            return retVal;
+            return this.ocx.OpenFile(strFilePath);
         }
         
         /// <summary>
