@@ -35,7 +35,7 @@ Public Class Form1Tests
 
             Dim g As New Form1
             g.ToolStripComboBox1.Text = path
-            Assert.Empty(Answer(Sub() g.ToolStripMenuItem1.PerformClick()))
+            Assert.Empty(Answer(Sub() g.OpenToolStripMenuItem.PerformClick()))
             Assert.Equal("round trip", g.RichTextBox1.Text.TrimEnd())
             Assert.True(g.RichTextBox1.SelectionFont.Bold)
         Finally
@@ -49,7 +49,7 @@ Public Class Form1Tests
     Public Sub EmptyOrMissingPathIsReported(ByVal path As String)
         Dim f As New Form1
         f.ToolStripComboBox1.Text = path
-        Assert.Equal({"Error"}, Answer(Sub() f.ToolStripMenuItem1.PerformClick()))
+        Assert.Equal({"Error"}, Answer(Sub() f.OpenToolStripMenuItem.PerformClick()))
         Assert.Equal({"Error"}, Answer(Sub() f.SaveToolStripMenuItem.PerformClick()))
     End Sub
 
