@@ -1,6 +1,6 @@
 Public Class Form1
 
-    Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles OpenToolStripMenuItem.Click
+    Private Sub OpenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenToolStripMenuItem.Click
         Try
             ' Non-RTF files or an empty path throw; the message box reports it.
             RichTextBox1.LoadFile(ToolStripComboBox1.Text, RichTextBoxStreamType.RichText)
